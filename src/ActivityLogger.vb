@@ -55,7 +55,7 @@ Public Class ActivityLogger
 
   End Sub
 
-  Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnSave.Click
+  Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
     ' Writes the Rtf form to keep formatting; an existing file of that name is overwritten.
     File.WriteAllText(CommonStuff.LogOutput + "\ActivityLogger.rtf", rtcLogger.Rtf)
   End Sub
