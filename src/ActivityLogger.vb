@@ -17,7 +17,7 @@ Public Class ActivityLogger
   End Sub
 
   ' used above in btnPrint_Click
-  Private Sub prnDoc_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
+  Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
     Dim charactersOnPage As Integer = 0
     Dim linesPerPage As Integer = 0
     Dim sf As New StringFormat()
